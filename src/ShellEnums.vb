@@ -1,0 +1,25 @@
+''' <summary>
+''' UInteger because the high-bit values overflow Integer.
+''' </summary>
+Public Enum SIGDN As UInteger
+DESKTOPABSOLUTEEDITING = &H8004C000UI
+DESKTOPABSOLUTEPARSING = &H80028000UI
+FILESYSPATH = &H80058000UI
+NORMALDISPLAY = 0UI
+PARENTRELATIVEEDITING = &H80031001UI
+PARENTRELATIVEFORADDRESSBAR = &H8001C001UI
+PARENTRELATIVEPARSING = &H80018001UI
+URL = &H80068000UI
+End Enum
+
+<Flags()> Public Enum SIIGBF
+    SIIGBF_BIGGERSIZEOK = &H1
+    SIIGBF_ICONONLY = &H4
+    SIIGBF_INCACHEONLY = &H10
+    SIIGBF_MEMORYONLY = &H2
+    ''' <summary>
+    ''' Zero is the default, so HasFlag on it is always true.
+    ''' </summary>
+    SIIGBF_RESIZETOFIT = &H0
+    SIIGBF_THUMBNAILONLY = &H8
+End Enum
